@@ -325,8 +325,8 @@ Public Class Form1
             Dim str As String = Label1.Text & ": " & Label2.Text & vbCr & vbLf & Label3.Text & ": " & Label4.Text & vbCr & vbLf & vbCr & vbLf & Label5.Text & ": " & Label6.Text & vbCr & vbLf & Label7.Text & ": " & Label8.Text
             saveFileDialog.Filter = "TXT Files (*.txt*)|*.txt"
             If saveFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                ' This path has no delete, so choosing an existing file appends to it.
-                My.Computer.FileSystem.WriteAllText(saveFileDialog.FileName, str, True)
+                ' append False: a file chosen to be overwritten is replaced, not added to.
+                My.Computer.FileSystem.WriteAllText(saveFileDialog.FileName, str, False)
             End If
         Catch ex As Exception
         End Try
@@ -345,6 +345,7 @@ Public Class Form1
         Label2.Text = My.Computer.Info.OSFullName
 
         Label3.Text = "OS Version"
+        Label4.Text = My.Computer.Info.OSVersion
         Label7.Text = "System Owner"
 
         Label14.Text = "System Language"
@@ -372,6 +373,7 @@ Public Class Form1
         Label7.Text = "Product ID"
         Label10.Text = "Service Pack"
         Label12.Text = "Registered Owner"
+        Label14.Text = "Reg. Organisation"
 
         ' tmphold1 holds the "32 Bit" or "64 Bit" text set in Load, because System Info writes
         ' over Label6.
