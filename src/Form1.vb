@@ -38,6 +38,7 @@ Public Class Form1
                 DigitalId = TryCast(WinNTRegistryKey.GetValue("DigitalProductId"), Byte())
                 WinNTRegistryKey.Close()
             End If
+            regkey.Close()
             Return DigitalId
         End Function
 
@@ -46,6 +47,7 @@ Public Class Form1
         ''' Reads bytes 52 to 66 of DigitalId as one little-endian base-24 number and returns a
         ''' 29-character key made of five groups of five, joined by dashes. DigitalId must be
         ''' non-null and hold at least 68 bytes, because the copy below reads up to index 67.
+        ''' Windows 8 and later mark their ids with bit 3 of byte 66; their key holds an "N".
         ''' </summary>
         Public Shared Function WInnKeyFinder(ByVal DigitalId As Byte()) As String
 
@@ -63,6 +65,9 @@ Public Class Form1
             For i = keyStartIndex To keyEndIndex
                 List.Add(DigitalId(i))
             Next
+            ' The Windows 8 flag is not part of the number, so it is cleared before the division.
+            Dim isWin8 As Boolean = (DigitalId(66) And 8) <> 0
+            List(14) = CByte(List(14)) And CByte(&HF7)
 
             ' The key is filled right to left. Dashes go at positions 5, 11, 17 and 23, where (i +
             ' 1) Mod 6 = 0, and each of the other 25 positions gets one base-24 digit.
@@ -92,6 +97,11 @@ Public Class Form1
                 End If
             End While
 
+            ' With the flag, the first digit (value, the last remainder) is where the "N" goes
+            ' among the other 24, which are then grouped by five again.
+            If isWin8 Then
+                Return New String(sKeyOutput).Replace("-", "").Substring(1).Insert(value, "N").Insert(20, "-").Insert(15, "-").Insert(10, "-").Insert(5, "-")
+            End If
             Return New String(sKeyOutput)
         End Function
 
@@ -154,7 +164,9 @@ Public Class Form1
                 Label4.Text = CStr(reg123.GetValue("ProductKey"))
             Case "2"
 
-                Dim WindowsProductKey As String = KeyDecoder.WInnKeyFinder(KeyDecoder.GetRegistryDigitalProductId(KeyDecoder.Key.Windows))
+                ' With no DigitalProductId there is no key to decode.
+                Dim DigitalId As Byte() = KeyDecoder.GetRegistryDigitalProductId(KeyDecoder.Key.Windows)
+                Dim WindowsProductKey As String = If(DigitalId Is Nothing, "Not Found", KeyDecoder.WInnKeyFinder(DigitalId))
                 Label4.Text = WindowsProductKey : keystore = Label4.Text
                 If (Environment.Is64BitOperatingSystem) Then
                     Label6.Text = "64 Bit"
@@ -181,6 +193,7 @@ Public Class Form1
                     End If
                     Label13.Text = CStr(Regread2.GetValue("RegisteredOwner"))
                     Label15.Text = CStr(Regread2.GetValue("RegisteredOrganization"))
+                    Regread2.Close()
 
                     ' These copies let Button1_Click_1 put the key view back after System Info has
                     ' written over the same labels.
@@ -192,10 +205,12 @@ Public Class Form1
 
 
                     reg2 = Regread1.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0", False)
+                    Regread1.Close()
 
                     ' If ProcessorNameString is missing, ToString throws, the Catch swallows it,
                     ' and _cpuName stays Nothing, so System Info shows a blank CPU line.
                     _cpuName = reg2.GetValue("ProcessorNameString").ToString.Trim
+                    reg2.Close()
 
                 Catch ex As Exception
                 End Try
@@ -206,8 +221,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This has no Handles clause; the Windows CD Key menu item calls it, while Button1 runs
-    ''' Button1_Click_1.
+    ''' This has no Handles clause and nothing calls it; Button1 and the Windows CD Key menu item
+    ''' run Button1_Click_1, which also puts the captions back after System Info.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim tmphold As String = Nothing
@@ -297,6 +312,7 @@ Public Class Form1
                 My.Computer.FileSystem.WriteAllText(saveFileDialog.FileName, str, True)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -329,6 +345,7 @@ Public Class Form1
                 My.Computer.FileSystem.WriteAllText(saveFileDialog.FileName, str, False)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -411,7 +428,7 @@ Public Class Form1
 
 
     Private Sub WindowsCDKeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WindowsCDKeyToolStripMenuItem.Click
-        Button1_Click(sender, e)
+        Button1_Click_1(sender, e)
         UpdateInfo.Visible = True
     End Sub
 

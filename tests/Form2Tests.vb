@@ -9,7 +9,7 @@ Public Class Form2Tests
         Try
             Dim office2003 = Registry.LocalMachine.CreateSubKey(Office & "\11.0\Registration\{90110409-6000-11D3-8CFE-0150048383C9}")
             office2003.SetValue("ProductName", "Microsoft Office 2003")
-            office2003.SetValue("DigitalProductId", DigitalProductId({1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15}), RegistryValueKind.Binary)
+            office2003.SetValue("DigitalProductId", DigitalProductId({1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 6}), RegistryValueKind.Binary)
             Dim office2010 = Registry.LocalMachine.CreateSubKey(Office & "\14.0\Registration\{90140000-0011-0000-0000-0000000FF1CE}")
             office2010.SetValue("ProductName", "Microsoft Office 2010")
             ' 0x563412: the key's last five digits, worked out by hand in base 24, are 2BYB3
@@ -18,7 +18,7 @@ Public Class Form2Tests
 
             Using form As New Form2(Office, "TESTPC")
                 Assert.Contains("TESTPC", form.Label1.Text)
-                Assert.Contains("Microsoft Office 2003: QWXBG-9RBY2-MCG7P-KT6GW-XP4VP", form.TextBox1.Text)
+                Assert.Contains("Microsoft Office 2003: 9V2Q4-FT669-GMTBX-73MP2-7XFVP", form.TextBox1.Text)
                 Assert.Contains("Microsoft Office 2010: BBBBB-BBBBB-BBBBB-BBBBB-2BYB3", form.TextBox1.Text)
             End Using
         Finally
