@@ -154,15 +154,14 @@ Public Class Form1
         Label3.Text = "Product Key"
 
 
-        ' CStr on the PlatformID enum gives its number: "1" is Win32Windows and "2" is Win32NT. On
-        ' any other platform nothing is read, and the labels keep their designer text.
-        Select Case CStr(Environment.OSVersion.Platform)
-            Case "1"
+        ' On any other platform nothing is read, and the labels keep their designer text.
+        Select Case Environment.OSVersion.Platform
+            Case PlatformID.Win32Windows
                 reg123 = Microsoft.Win32.RegistryKey.OpenBaseKey(Microsoft.Win32.RegistryHive.LocalMachine, Microsoft.Win32.RegistryView.Registry32)
                 reg123.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion", False)
                 Label2.Text = CStr(reg123.GetValue("ProductName"))
                 Label4.Text = CStr(reg123.GetValue("ProductKey"))
-            Case "2"
+            Case PlatformID.Win32NT
 
                 ' With no DigitalProductId there is no key to decode.
                 Dim DigitalId As Byte() = KeyDecoder.GetRegistryDigitalProductId(KeyDecoder.Key.Windows)
