@@ -137,12 +137,12 @@ Public Class Form1
     Dim reg1 As Microsoft.Win32.RegistryKey = Nothing
     Dim reg2 As Microsoft.Win32.RegistryKey = Nothing
     Public ViewReg As RegistryView    '"Win32 or Win64"
-    Public keystore As String
+    Public _productKeyValue As String
     Public _productIdValue As String
     Public _servicePackValue As String
     Public _registeredOwnerValue As String
     Public _registeredOrgValue As String
-    Public tmphold1 As String
+    Public _osPlatformValue As String
     Public _cpuName As String
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -166,14 +166,14 @@ Public Class Form1
                 ' With no DigitalProductId there is no key to decode.
                 Dim DigitalId As Byte() = KeyDecoder.GetRegistryDigitalProductId(KeyDecoder.Key.Windows)
                 Dim WindowsProductKey As String = If(DigitalId Is Nothing, "Not Found", KeyDecoder.WInnKeyFinder(DigitalId))
-                Label4.Text = WindowsProductKey : keystore = Label4.Text
+                Label4.Text = WindowsProductKey : _productKeyValue = Label4.Text
                 If (Environment.Is64BitOperatingSystem) Then
                     Label6.Text = "64 Bit"
-                    tmphold1 = "64 Bit"
+                    _osPlatformValue = "64 Bit"
                     ViewReg = RegistryView.Registry64
                 Else
                     Label6.Text = "32 Bit"
-                    tmphold1 = "32 Bit"
+                    _osPlatformValue = "32 Bit"
                     ViewReg = RegistryView.Registry32
                 End If
 
@@ -229,7 +229,7 @@ Public Class Form1
 
         Label3.Text = "Product Key"
 
-        Label4.Text = keystore
+        Label4.Text = _productKeyValue
         GroupBox1.ForeColor = Color.DarkCyan
         Label9.Visible = True
         Label8.Text = _productIdValue
@@ -391,12 +391,12 @@ Public Class Form1
         Label12.Text = "Registered Owner"
         Label14.Text = "Reg. Organisation"
 
-        ' tmphold1 holds the "32 Bit" or "64 Bit" text set in Load, because System Info writes
-        ' over Label6.
-        Label6.Text = tmphold1
+        ' _osPlatformValue holds the "32 Bit" or "64 Bit" text set in Load, because System Info
+        ' writes over Label6.
+        Label6.Text = _osPlatformValue
 
         Button5.Visible = True
-        Label4.Text = keystore
+        Label4.Text = _productKeyValue
         GroupBox1.ForeColor = Color.DarkCyan
         Label9.Visible = True
         Label20.Visible = True

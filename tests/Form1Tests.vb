@@ -7,8 +7,8 @@ Public Class Form1Tests
         Using form As New Form1()
             form.Show()
             ' The values that Form1_Load caches on Windows
-            form.keystore = "QWXBG-9RBY2-MCG7P-KT6GW-XP4VP"
-            form.tmphold1 = "64 Bit"
+            form._productKeyValue = "QWXBG-9RBY2-MCG7P-KT6GW-XP4VP"
+            form._osPlatformValue = "64 Bit"
             form._productIdValue = "00330-80000-00000-AA123"
             form._servicePackValue = "Not Installed"
             form._registeredOwnerValue = "Owner"
