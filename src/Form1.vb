@@ -200,7 +200,7 @@ Public Class Form1
                     _servicePackValue = Label11.Text
                     _registeredOwnerValue = Label13.Text
                     _registeredOrgValue = Label15.Text
-                    Label17.Text = System.Environment.UserDomainName.ToString()
+                    Label17.Text = System.Environment.UserDomainName
 
 
                     reg2 = Regread1.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0", False)
@@ -224,7 +224,6 @@ Public Class Form1
     ''' run Button1_Click_1, which also puts the captions back after System Info.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim tmphold As String = Nothing
         GroupBox1.Text = "Windows Product Key Info."
 
         Label3.Text = "Product Key"
@@ -375,13 +374,12 @@ Public Class Form1
         Label16.Text = "Usable Memory (RAM)"
         ' 1073741824 is 2^30 bytes. For example, 8589934592 bytes / 1073741824 = 8, shown as "8
         ' GB".
-        Label17.Text = String.Format("{0} GB", Math.Round((My.Computer.Info.TotalPhysicalMemory / 1073741824), 2)).ToString
+        Label17.Text = String.Format("{0} GB", Math.Round((My.Computer.Info.TotalPhysicalMemory / 1073741824), 2))
 
 
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim tmphold As String = Nothing
         UpdateInfo.Visible = True
         GroupBox1.Text = "Windows Product Key Info."
 
@@ -408,7 +406,7 @@ Public Class Form1
         Label13.Text = _registeredOwnerValue
         Label15.Text = _registeredOrgValue
 
-        Label17.Text = System.Environment.UserDomainName.ToString()
+        Label17.Text = System.Environment.UserDomainName
         Label16.Text = "Domain name"
     End Sub
 
@@ -465,7 +463,7 @@ Public Class Form1
         Clipboard.Clear()
         ' SetText rejects an empty string, so an empty Label4 raises here after the clipboard has
         ' already been cleared.
-        Clipboard.SetText(Label4.Text.ToString)
+        Clipboard.SetText(Label4.Text)
 
     End Sub
 
